@@ -1,0 +1,3 @@
+Public Class Acercade
+
+End Class

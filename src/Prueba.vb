@@ -1,0 +1,3 @@
+Public Class Prueba
+
+End Class
