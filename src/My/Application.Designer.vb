@@ -1,7 +1,6 @@
 Namespace My
 
-    'NOTA: este archivo lo genera el Diseñador de proyectos de Visual Basic; arranca la aplicación
-    'con el formulario principal y la termina cuando ese formulario se cierra.
+    'Arranca la aplicación con el formulario principal y la termina cuando ese formulario se cierra.
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
