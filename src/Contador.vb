@@ -139,10 +139,10 @@ Public Class Contador
             End If
         Else
 
-            ' The clock is read back from the label's "mm:ss" text, so minutes must have two
-            ' digits. "12:34" gives 12 minutes and 34 seconds.
-            conSegundos = Mid(cuenta.Text, 4, 2)
-            conMinutos = Mid(cuenta.Text, 1, 2)
+            ' The clock is read back from the label's "mm:ss" text, split at the colon. "12:34"
+            ' gives 12 minutes and 34 seconds, and "100:05" gives 100 and 5.
+            conSegundos = Mid(cuenta.Text, InStr(cuenta.Text, ":") + 1, 2)
+            conMinutos = Mid(cuenta.Text, 1, InStr(cuenta.Text, ":") - 1)
             datosRecogidos = False
         End If
         If modo = 1 Then

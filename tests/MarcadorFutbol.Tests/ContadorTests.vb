@@ -63,6 +63,15 @@ Public Class ContadorTests
                         Ui.Tic(c.timerAdelante)
                         Assert.Equal("00:04", c.cuenta.Text)
 
+                        c = Abrir(1, 99)
+                        Ui.Tecla(c, Keys.Control Or Keys.R)
+                        Ui.Tic(c.timerAdelante, 61)
+                        Assert.Equal("100:01", c.cuenta.Text)
+                        Ui.Tecla(c, Keys.Control Or Keys.P)
+                        Ui.Tecla(c, Keys.Control Or Keys.P)
+                        Ui.Tic(c.timerAdelante)
+                        Assert.Equal("100:02", c.cuenta.Text)
+
                         c = Abrir(2, 10)
                         Ui.Tecla(c, Keys.Control Or Keys.R)
                         Ui.Tic(c.timerAtras, 2)
