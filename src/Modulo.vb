@@ -74,6 +74,11 @@ Module Modulo
             If InStr(CadenaTag, cadena) > 0 Then
                 posIni = InStr(CadenaTag, cadena) + cadena.Length
                 posFin = InStr(posIni, CadenaTag, ">")
+                If posFin = 0 Then
+                    ' A tag with no ">" runs to the end of the text, and is closed here.
+                    CadenaTag = CadenaTag & ">"
+                    posFin = Len(CadenaTag)
+                End If
                 EditaValorTag = Left(CadenaTag, posIni - 1) & ValorTag & Mid(CadenaTag, posFin)
             Else
                 EditaValorTag = CadenaTag & "<" & Etiqueta & ": " & ValorTag & ">"

@@ -52,7 +52,7 @@ Public Class ModuloTests
         Assert.Null(ExtraeValorTag("<minutos: 45", "minutos"))
         Assert.Equal("<Equipo1: Casa><minutos: 40>", EditaValorTag(cadena, "minutos", "40"))
         Assert.Equal(cadena & "<Equipo2: Fuera>", EditaValorTag(cadena, "Equipo2", "Fuera"))
-        Assert.Null(EditaValorTag("<minutos: 45", "minutos", "40"))
+        Assert.Equal("<minutos: 40>", EditaValorTag("<minutos: 45", "minutos", "40"))
     End Sub
 
     <Fact>
