@@ -298,31 +298,31 @@ Public Class Contador
             Dim aContador() As String
             Dim aMarcador() As String
             Dim aPartes() As String
-            Dim Cuadrile1 As Drawing.Font
-            Dim Cuadrile2 As Drawing.Font
-            Dim Cuadrile3 As Drawing.Font
-            Dim Cuadrile4 As Drawing.Font
+            Dim fuenteEquipos As Drawing.Font
+            Dim fuenteContador As Drawing.Font
+            Dim fuenteMarcador As Drawing.Font
+            Dim fuentePartes As Drawing.Font
             ' Each setting is "font|colour". Index 0 goes to stringToFont and index 1 is an ARGB
             ' integer.
             Equipos = lEquipos.Split("|")
             aContador = lContador.Split("|")
             aMarcador = lMarcador.Split("|")
             aPartes = lPartes.Split("|")
-            Cuadrile1 = stringToFont(Equipos(0))
-            Cuadrile2 = stringToFont(aContador(0))
-            Cuadrile3 = stringToFont(aMarcador(0))
-            Cuadrile4 = stringToFont(aPartes(0))
-            lequipo1.Font = Cuadrile1
-            lequipo2.Font = Cuadrile1
+            fuenteEquipos = stringToFont(Equipos(0))
+            fuenteContador = stringToFont(aContador(0))
+            fuenteMarcador = stringToFont(aMarcador(0))
+            fuentePartes = stringToFont(aPartes(0))
+            lequipo1.Font = fuenteEquipos
+            lequipo2.Font = fuenteEquipos
             lequipo1.ForeColor = Drawing.Color.FromArgb(Equipos(1))
             lequipo2.ForeColor = Drawing.Color.FromArgb(Equipos(1))
-            cuenta.Font = Cuadrile2
+            cuenta.Font = fuenteContador
             cuenta.ForeColor = Drawing.Color.FromArgb(aContador(1))
-            marcador1.Font = Cuadrile3
-            marcador2.Font = Cuadrile3
+            marcador1.Font = fuenteMarcador
+            marcador2.Font = fuenteMarcador
             marcador1.ForeColor = Drawing.Color.FromArgb(aMarcador(1))
             marcador2.ForeColor = Drawing.Color.FromArgb(aMarcador(1))
-            partes.Font = Cuadrile4
+            partes.Font = fuentePartes
             partes.ForeColor = Drawing.Color.FromArgb(aPartes(1))
             Me.BackColor = Drawing.Color.FromArgb(cPantalla)
             ' Each score sits 4 pixels right of its team name.
