@@ -30,7 +30,7 @@ Partial Class principal
         Me.PictureBox3 = New System.Windows.Forms.PictureBox
         Me.Label3 = New System.Windows.Forms.Label
         Me.menu = New System.Windows.Forms.MenuStrip
-        Me.menuMarcador = New System.Windows.Forms.ToolStripMenuItem
+        Me.menuSalir = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.menuOpciones = New System.Windows.Forms.ToolStripMenuItem
         Me.menuAyuda = New System.Windows.Forms.ToolStripMenuItem
@@ -108,18 +108,18 @@ Partial Class principal
         'menu
         '
         Me.menu.BackColor = System.Drawing.Color.LightBlue
-        Me.menu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.menuMarcador, Me.ToolStripMenuItem1, Me.menuOpciones, Me.menuAyuda})
+        Me.menu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.menuSalir, Me.ToolStripMenuItem1, Me.menuOpciones, Me.menuAyuda})
         Me.menu.Location = New System.Drawing.Point(0, 0)
         Me.menu.Name = "menu"
         Me.menu.Size = New System.Drawing.Size(976, 24)
         Me.menu.TabIndex = 6
         Me.menu.Text = "MenuStrip1"
         '
-        'menuMarcador
+        'menuSalir
         '
-        Me.menuMarcador.Name = "menuMarcador"
-        Me.menuMarcador.Size = New System.Drawing.Size(41, 20)
-        Me.menuMarcador.Text = "Salir"
+        Me.menuSalir.Name = "menuSalir"
+        Me.menuSalir.Size = New System.Drawing.Size(41, 20)
+        Me.menuSalir.Text = "Salir"
         '
         'ToolStripMenuItem1
         '
@@ -204,7 +204,7 @@ Partial Class principal
     Friend WithEvents AyudaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CaracterísticasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AcercaDeTSMarcadorFútbolToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuMarcador As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuSalir As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
 

@@ -96,7 +96,7 @@ Public Class principal
         System.Diagnostics.Process.Start(Application.StartupPath + "/Caracteristicas.pdf", 1)
     End Sub
 
-    Private Sub menuMarcador_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuMarcador.Click
+    Private Sub menuSalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuSalir.Click
         ' The "Salir" item closes the whole application.
         Application.Exit()
     End Sub
