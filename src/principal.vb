@@ -41,8 +41,8 @@ Public Class principal
                     End If
                     .minutosDefec.Text = minutos
                 End With
-                ' Each style string is "font|ARGB colour", as built at 66-69; index 0 is the font
-                ' part.
+                ' Each style string is "font|ARGB colour", as built in the demo branch below; index 0
+                ' is the font part.
                 Dim divisiones() As String = lEquipos.Split("|")
                 Dim divisiones2() As String = lContador.Split("|")
                 Dim divisiones3() As String = lMarcador.Split("|")
@@ -56,7 +56,7 @@ Public Class principal
             licencia.Text = "Versión Demostración"
             Equipo1 = "Equipo A"
             Equipo2 = "Equipo B"
-            ' The name is kept in the form that CAsciiANombre turns back into text at 33-34.
+            ' The name is kept in the form that CAsciiANombre turns back into text above.
             cMarcador = NombreACAscii("Demostración")
             Dim fuente2 As New FontFamily("Verdana")
             Dim fontTextos As New Font(fuente2, 12, FontStyle.Bold)
