@@ -1,6 +1,6 @@
 Public Class principal
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub principal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         EsDemo = True
         Dim width As Integer = Screen.PrimaryScreen.Bounds.Width
         Dim height As Integer = Screen.PrimaryScreen.Bounds.Height
